@@ -183,7 +183,7 @@ Public Class JaltaNix
             StoreDetails4Print = StoreDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ' The client name loses "&" and spaces to form the logo folder, e.g. "A & B Pharma"
             ' gives "ABPharma".
-            BillCopyListQuavivo.BPPILogo.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Con).Replace("&", "").Replace(" ", "") & "/quavivo.jpg"
+            BillCopyListQuavivo.VELBEZALogo.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Con).Replace("&", "").Replace(" ", "") & "/quavivo.jpg"
             xn = DoctorDocument.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
             If Not Setup.GetClientName(Con) = "" Then
                 BillCopyListQuavivo.lblSetup.Text = Setup.GetClientName(Con)
