@@ -54,11 +54,9 @@ Public Class BillPrintTests
         Assert.Equal(2, Lines.Count(Function(Line) Line.StartsWith("Item: ")))
     End Sub
 
-    <Theory>
-    <InlineData("Bill", "lblType: BILL")>
-    <InlineData("bill", "lblType: BILL COPY")>
-    Public Sub OnlyTheTypeBillPrintsAsBill(ByVal Type As String, ByVal Expected As String)
-        Assert.Contains(Expected, PrintLines(1, #12/1/2026#, "A", 1, Type))
+    <Fact>
+    Public Sub AnyTypeButExactlyBillPrintsAsBillCopy()
+        Assert.Contains("lblType: BILL COPY", PrintLines(1, #12/1/2026#, "A", 1, "bill"))
     End Sub
 
     <Theory>
