@@ -23,7 +23,9 @@ Public Module Program
     ''' </summary>
     Function Describe(ByVal Report As XtraReport) As String
         Dim Text As New Text.StringBuilder
+        Dim Bindings As New List(Of XRBinding)
         For Each Control As XRControl In AllControls(Report)
+            Bindings.AddRange(Control.DataBindings)
             If TypeOf Control Is XRPictureBox Then
                 Text.AppendLine(Control.Name & ": " & CType(Control, XRPictureBox).ImageUrl)
             ElseIf TypeOf Control Is XRRichText Then
@@ -31,10 +33,6 @@ Public Module Program
             ElseIf Not String.IsNullOrEmpty(Control.Text) Then
                 Text.AppendLine(Control.Name & ": " & Control.Text)
             End If
-        Next
-        Dim Bindings As New List(Of XRBinding)
-        For Each Control As XRControl In AllControls(Report)
-            Bindings.AddRange(Control.DataBindings)
         Next
         Dim Items As Data.DataTable = CType(Report.DataSource, Data.DataSet).Tables(Report.DataMember)
         For Each Row As Data.DataRow In Items.Rows

@@ -36,8 +36,10 @@ Namespace DevExpress.XtraReports.UI
         End Sub
     End Class
 
+    ''' <summary>Every control; the designer casts tables, rich texts and the report to ISupportInitialize.</summary>
     Public Class XRControl
         Inherits Component
+        Implements ISupportInitialize
 
         Public Property Name As String
         Public Property Text As String
@@ -59,6 +61,12 @@ Namespace DevExpress.XtraReports.UI
                 Size = New Size(Size.Width, value)
             End Set
         End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class XRLabel
@@ -77,15 +85,8 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRTable
         Inherits XRControl
-        Implements ISupportInitialize
 
         Public ReadOnly Property Rows As New List(Of XRTableRow)
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class XRPictureBox
@@ -97,19 +98,12 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRRichText
         Inherits XRControl
-        Implements ISupportInitialize
 
         Public Property SerializableRtfString As String
 
         ''' <summary>Puts the RTF of the file at path into this control.</summary>
         Public Sub LoadFile(ByVal path As String)
             SerializableRtfString = System.IO.File.ReadAllText(path)
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
@@ -139,7 +133,6 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XtraReport
         Inherits Band
-        Implements ISupportInitialize
 
         Public ReadOnly Property Bands As New List(Of Band)
         Public Property Margins As System.Drawing.Printing.Margins
@@ -149,12 +142,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property Version As String
         Public Property DataSource As Object
         Public Property DataMember As String
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
 End Namespace
