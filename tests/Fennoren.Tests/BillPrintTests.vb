@@ -34,14 +34,14 @@ Public Class BillPrintTests
     End Sub
 
     Private Function PrintLines(ByVal StoreCode As Integer, ByVal BillDate As Date, ByVal Series As String, ByVal Number As Integer, Optional ByVal Type As String = "Bill") As String()
-        Return Example.Program.Describe(Host.CreatePrint(StoreCode, BillDate, Series, Number, Type)).Split(ControlChars.Lf)
+        Return Example.Program.Describe(Host.CreatePrint(StoreCode, BillDate, Series, Number, Type)).Split({vbCrLf, vbLf}, StringSplitOptions.None)
     End Function
 
     <Fact>
     Public Sub CreatePrintFillsTheReportFromTheBillAndTheStore()
         Dim Lines() As String = PrintLines(1, #12/1/2026#, "A", 1)
         For Each Expected As String In {
-            "lblSetup: Test Pharma", "VELBEZALogo: /shopaid/logo/TestPharma/quavivo.jpg",
+            "lblSetup: Test Pharma", "Message 1", "Message 2", "Message 3", "VELBEZALogo: /shopaid/logo/TestPharma/quavivo.jpg",
             "cellStoreAddress: 1 First Street, Block C, Nashik - 422001.", "cellPhone: 900", "cellTIN: 27STORE1",
             "lblType: BILL", "cellBillNum: A1", "cellDate: 01/12/2026 - 09:05", "cellPOS: Maharashtra & 27",
             "cellPatientName: Ravi & Sons , GSTIN : 27RAVI", "cellPatientAddress: Lane 4, Nashik - 422002",

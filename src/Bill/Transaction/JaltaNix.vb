@@ -113,7 +113,7 @@ Public Class JaltaNix
     ''' reached.
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
-        Dim Step1 As UShort
+        Dim Step1 As String = "0"
         Dim Doc As New XmlDocument
         Dim Da As Data.Common.DbDataAdapter = Nothing
         
@@ -373,11 +373,11 @@ Public Class JaltaNix
                     Taxstr = Taxstr + "CESS:" + xn.Attributes("CESS").Value + ","
                 End If
             End If
-            ' The check always passes because "Break Up:" alone is nine characters. Substring
-            ' drops the last character, the comma after the last tax part: "Break
-            ' Up:CGST:9.00,SGST:9.00," becomes "Break Up:CGST:9.00,SGST:9.00".
+            ' The check always passes because "Break Up:" alone is nine characters. TrimEnd
+            ' drops the comma after the last tax part: "Break Up:CGST:9.00,SGST:9.00," becomes
+            ' "Break Up:CGST:9.00,SGST:9.00", and "Break Up:" alone stays as it is.
             If Taxstr.Length > 1 Then
-                BillCopyListQuavivo.cellTaxBreakUp.Text = Taxstr.Substring(0, Taxstr.Length - 1)
+                BillCopyListQuavivo.cellTaxBreakUp.Text = Taxstr.TrimEnd(","c)
             End If
             ' DiscountAmount must be present. An empty value prints as "0.00".
             If Not xn.Attributes("DiscountAmount").Value = "" Then
@@ -423,6 +423,8 @@ Public Class JaltaNix
                     sbAdd.Append(ParamsXMLNode.Attributes("ParameterValue").Value & vbCrLf)
                 End If
             Next
+            ' The header lines print under the client name.
+            BillCopyListQuavivo.lblSetup.Text = (BillCopyListQuavivo.lblSetup.Text & vbCrLf & sbAdd.ToString()).Trim(vbCrLf.ToCharArray())
             Return BillCopyListQuavivo
         Catch ex As Exception
             ' The message carries the last Step1 value reached, so a failure can be placed within
