@@ -114,13 +114,13 @@ Public Class JaltaNix
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
         Dim Step1 As String = "0"
-        Dim Doc As New XmlDocument
+        Dim OptionsDocument As New XmlDocument
         Dim Da As Data.Common.DbDataAdapter = Nothing
         
         Dim xn As XmlNode
         Dim BillNumber As String
         Dim DetailXML As String
-        Dim DoctorChargesXML As String
+        Dim HeaderXML As String
         Dim StoreXML As String
         Dim StoreDocument As XmlDocument = Nothing
         Dim BillCopyListQuavivo As New RWBill4Quavivo()
@@ -128,10 +128,10 @@ Public Class JaltaNix
         Dim sb As New StringBuilder
         Dim DiscountAmount As Double = 0.0
         Dim DoctorFeesAmount As Double = 0.0
-        Dim DoctorDocument As XmlDocument
+        Dim HeaderDocument As XmlDocument
         Dim StoreDetails4Print As XmlNode
         Dim CurrentDate As DateTime
-        Dim XmlDoc1 As XmlDocument
+        Dim DetailDocument As XmlDocument
         Dim FinalProdDS As DataSet
         Dim oColumn As DataColumn
         Dim BOP As OptionGroup
@@ -149,22 +149,22 @@ Public Class JaltaNix
             ParamTable.Add("SCode", Print_StoreCode)
             ' Series and number are joined without a separator, e.g. "A" and 105 give "A105".
             BillNumber = Print_TransactionSeries & Print_TransactionNumber
-            DoctorChargesXML = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, 2)
+            HeaderXML = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, 2)
             DetailXML = BillPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, 2)
             Step1 = "2"
             ' The procedure returns either bill XML or a message text. Anything without the root
             ' tag is thrown together with the procedure name, so the error shows which call
             ' failed.
-            If DoctorChargesXML.Contains("<BillInfo>") Then
-                DoctorDocument = New XmlDocument
-                DoctorDocument.LoadXml(DoctorChargesXML)
+            If HeaderXML.Contains("<BillInfo>") Then
+                HeaderDocument = New XmlDocument
+                HeaderDocument.LoadXml(HeaderXML)
             Else
-                Throw New ApplicationException(DoctorChargesXML & " - " & "ssp_BillCopyHeader4Print")
+                Throw New ApplicationException(HeaderXML & " - " & "ssp_BillCopyHeader4Print")
             End If
             Step1 = "3"
             If DetailXML.Contains("<BillInfo>") Then
-                XmlDoc1 = New XmlDocument
-                XmlDoc1.LoadXml(DetailXML)
+                DetailDocument = New XmlDocument
+                DetailDocument.LoadXml(DetailXML)
             Else
                 Throw New ApplicationException(DetailXML & " - " & "ssp_BillCopyDetail4Print")
             End If
@@ -184,7 +184,7 @@ Public Class JaltaNix
             ' The client name loses "&" and spaces to form the logo folder, e.g. "A & B Pharma"
             ' gives "ABPharma".
             BillCopyListQuavivo.VELBEZALogo.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Con).Replace("&", "").Replace(" ", "") & "/quavivo.jpg"
-            xn = DoctorDocument.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
+            xn = HeaderDocument.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
             If Not Setup.GetClientName(Con) = "" Then
                 BillCopyListQuavivo.lblSetup.Text = Setup.GetClientName(Con)
             End If
@@ -406,7 +406,7 @@ Public Class JaltaNix
             Dim PK As String = ""
             ' Loads only the option parameters of the group described as 'Bill'.
             BOP = New OptionGroup("OptionGroupDescription = 'Bill'", Con)
-            Doc.LoadXml(BOP.GetOptionParametersXML(Print_StoreCode))
+            OptionsDocument.LoadXml(BOP.GetOptionParametersXML(Print_StoreCode))
             ' Looks up the three header message keys in order. Each key must exist in the option
             ' XML, because the node is used without a null check.
             For i5 As Integer = 0 To 2
@@ -417,7 +417,7 @@ Public Class JaltaNix
                 ElseIf i5 = 2 Then
                     PK = "BillHeaderMessage3"
                 End If
-                ParamsXMLNode = Doc.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & PK.ToString() & "']")
+                ParamsXMLNode = OptionsDocument.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & PK.ToString() & "']")
                 ' Blank messages are skipped, and each non-blank one ends with a line break.
                 If Not ParamsXMLNode.Attributes("ParameterValue").Value = "" Then
                     sbAdd.Append(ParamsXMLNode.Attributes("ParameterValue").Value & vbCrLf)
