@@ -113,7 +113,7 @@ Public Class JaltaNix
     ''' reached.
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
-        Dim Step1 As String = "0"
+        Dim CurrentStep As String = "0"
         Dim OptionsDocument As New XmlDocument
         Dim Da As Data.Common.DbDataAdapter = Nothing
         
@@ -134,12 +134,12 @@ Public Class JaltaNix
         Dim DetailDocument As XmlDocument
         Dim FinalProdDS As DataSet
         Dim oColumn As DataColumn
-        Dim BOP As OptionGroup
+        Dim BillOptionGroup As OptionGroup
         Dim ParamsXMLNode As XmlNode
         Dim QtyPrecision, RateGrossPrecision As String
         Try
             ParamTable = New Hashtable
-            Step1 = "1"
+            CurrentStep = "1"
             Con = Helper.GetConnection()
             ' Opens the connection only if it is not already open.
             If Con.State <> ConnectionState.Open Then Con.Open()
@@ -151,7 +151,7 @@ Public Class JaltaNix
             BillNumber = Print_TransactionSeries & Print_TransactionNumber
             HeaderXML = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, 2)
             DetailXML = BillPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, 2)
-            Step1 = "2"
+            CurrentStep = "2"
             ' The procedure returns either bill XML or a message text. Anything without the root
             ' tag is thrown together with the procedure name, so the error shows which call
             ' failed.
@@ -161,14 +161,14 @@ Public Class JaltaNix
             Else
                 Throw New ApplicationException(HeaderXML & " - " & "ssp_BillCopyHeader4Print")
             End If
-            Step1 = "3"
+            CurrentStep = "3"
             If DetailXML.Contains("<BillInfo>") Then
                 DetailDocument = New XmlDocument
                 DetailDocument.LoadXml(DetailXML)
             Else
                 Throw New ApplicationException(DetailXML & " - " & "ssp_BillCopyDetail4Print")
             End If
-            Step1 = "4"
+            CurrentStep = "4"
             ' For an Integer, Nothing means 0, so a store code of 0 skips the store lookup.
             If Not StoreCode = Nothing Then
                 StoreXML = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
@@ -179,7 +179,7 @@ Public Class JaltaNix
                     Throw New ApplicationException(StoreXML & " - " & "ssp_GetStoreDetails4PrintOut")
                 End If
             End If
-            Step1 = "5"
+            CurrentStep = "5"
             StoreDetails4Print = StoreDocument.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ' The client name loses "&" and spaces to form the logo folder, e.g. "A & B Pharma"
             ' gives "ABPharma".
@@ -228,10 +228,10 @@ Public Class JaltaNix
             End If
 
 
-            Step1 = "6"
+            CurrentStep = "6"
             BillCopyListQuavivo.cellStoreAddress.Text = sbAdd.ToString()
             sbAdd = New System.Text.StringBuilder()
-            Step1 = "7"
+            CurrentStep = "7"
             If Not xn.Attributes("BillNumber") Is Nothing AndAlso Not xn.Attributes("BillNumber").Value = "" Then
                 BillCopyListQuavivo.cellBillNum.Text = xn.Attributes("BillNumber").Value
             End If
@@ -253,7 +253,7 @@ Public Class JaltaNix
             If Not xn.Attributes("CAMobile") Is Nothing AndAlso Not xn.Attributes("CAMobile").Value = "" Then
                 BillCopyListQuavivo.cellPatientMobile.Text = xn.Attributes("CAMobile").Value
             End If
-            Step1 = "8.1"
+            CurrentStep = "8.1"
 
             If Not xn.Attributes("Address1") Is Nothing AndAlso Not xn.Attributes("Address1").Value = "" Then
                 BillCopyListQuavivo.cellPatientAddress.Text = xn.Attributes("Address1").Value + ", "
@@ -274,7 +274,7 @@ Public Class JaltaNix
             Else
                 BillCopyListQuavivo.cellPatientAddress.Text += xn.Attributes("CACityName").Value
             End If
-            Step1 = "8"
+            CurrentStep = "8"
             sbAdd = New System.Text.StringBuilder
 
             If Not xn.Attributes("PODStateName") Is Nothing AndAlso Not xn.Attributes("PODStateName").Value = "" Then
@@ -286,7 +286,7 @@ Public Class JaltaNix
             End If
 
             CurrentDate = Now
-            Step1 = "9"
+            CurrentStep = "9"
 
             ' Only the exact, case-sensitive value "Bill" prints as BILL. The property is
             ' overwritten with the printed label, so Type reads "BILL" or "BILL COPY" afterwards.
@@ -305,7 +305,7 @@ Public Class JaltaNix
             Dim sr As StringReader = New StringReader(DetailXML)
             FinalProdDS = New DataSet("Product")
             FinalProdDS.ReadXml(sr)
-            Step1 = "9.5"
+            CurrentStep = "9.5"
             ' The column must exist before the loop below writes TotAmount into each row.
             oColumn = New DataColumn("TotAmount", System.Type.GetType("System.Double"))
             FinalProdDS.Tables("Product").Columns.Add(oColumn)
@@ -318,7 +318,7 @@ Public Class JaltaNix
                 dr.Item("TotAmount") = CType(dr.Item("BillAmount"), Double) / CType(dr.Item("SaleUnit"), Double)
             Next
 
-            Step1 = "10"
+            CurrentStep = "10"
             QtyPrecision = Helper.GetPrecision4Trans()
             RateGrossPrecision = Helper.GetPrecision4Reports()
 
@@ -403,21 +403,21 @@ Public Class JaltaNix
 
             ' Header-Additional Lines-parameters
             sbAdd = New System.Text.StringBuilder
-            Dim PK As String = ""
+            Dim ParameterKey As String = ""
             ' Loads only the option parameters of the group described as 'Bill'.
-            BOP = New OptionGroup("OptionGroupDescription = 'Bill'", Con)
-            OptionsDocument.LoadXml(BOP.GetOptionParametersXML(Print_StoreCode))
+            BillOptionGroup = New OptionGroup("OptionGroupDescription = 'Bill'", Con)
+            OptionsDocument.LoadXml(BillOptionGroup.GetOptionParametersXML(Print_StoreCode))
             ' Looks up the three header message keys in order. Each key must exist in the option
             ' XML, because the node is used without a null check.
-            For i5 As Integer = 0 To 2
-                If i5 = 0 Then
-                    PK = "BillHeaderMessage1"
-                ElseIf i5 = 1 Then
-                    PK = "BillHeaderMessage2"
-                ElseIf i5 = 2 Then
-                    PK = "BillHeaderMessage3"
+            For i As Integer = 0 To 2
+                If i = 0 Then
+                    ParameterKey = "BillHeaderMessage1"
+                ElseIf i = 1 Then
+                    ParameterKey = "BillHeaderMessage2"
+                ElseIf i = 2 Then
+                    ParameterKey = "BillHeaderMessage3"
                 End If
-                ParamsXMLNode = OptionsDocument.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & PK.ToString() & "']")
+                ParamsXMLNode = OptionsDocument.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & ParameterKey.ToString() & "']")
                 ' Blank messages are skipped, and each non-blank one ends with a line break.
                 If Not ParamsXMLNode.Attributes("ParameterValue").Value = "" Then
                     sbAdd.Append(ParamsXMLNode.Attributes("ParameterValue").Value & vbCrLf)
@@ -427,9 +427,9 @@ Public Class JaltaNix
             BillCopyListQuavivo.lblSetup.Text = (BillCopyListQuavivo.lblSetup.Text & vbCrLf & sbAdd.ToString()).Trim(vbCrLf.ToCharArray())
             Return BillCopyListQuavivo
         Catch ex As Exception
-            ' The message carries the last Step1 value reached, so a failure can be placed within
+            ' The message carries the last CurrentStep value reached, so a failure can be placed in
             ' the sequence above.
-            Throw New ApplicationException("Error At : " & Step1 & "     Error : " & ex.Message)
+            Throw New ApplicationException("Error At : " & CurrentStep & "     Error : " & ex.Message)
         Finally
             ' Runs on success and on error, so the connection opened above is always closed before
             ' returning or rethrowing.
