@@ -115,22 +115,16 @@ Public Class JaltaNix
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
         Dim CurrentStep As String = "0"
         Dim OptionsDocument As New XmlDocument
-        Dim Da As Data.Common.DbDataAdapter = Nothing
         
         Dim xn As XmlNode
-        Dim BillNumber As String
         Dim DetailXML As String
         Dim HeaderXML As String
         Dim StoreXML As String
         Dim StoreDocument As XmlDocument = Nothing
         Dim BillCopyListQuavivo As New RWBill4Quavivo()
         Dim sbAdd As New System.Text.StringBuilder()
-        Dim sb As New StringBuilder
-        Dim DiscountAmount As Double = 0.0
-        Dim DoctorFeesAmount As Double = 0.0
         Dim HeaderDocument As XmlDocument
         Dim StoreDetails4Print As XmlNode
-        Dim CurrentDate As DateTime
         Dim DetailDocument As XmlDocument
         Dim FinalProdDS As DataSet
         Dim oColumn As DataColumn
@@ -147,8 +141,6 @@ Public Class JaltaNix
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
             ParamTable.Add("SCode", Print_StoreCode)
-            ' Series and number are joined without a separator, e.g. "A" and 105 give "A105".
-            BillNumber = Print_TransactionSeries & Print_TransactionNumber
             HeaderXML = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, 2)
             DetailXML = BillPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, 2)
             CurrentStep = "2"
@@ -241,8 +233,7 @@ Public Class JaltaNix
             End If
 
             If Not xn.Attributes("CustomerName") Is Nothing AndAlso Not xn.Attributes("CustomerName").Value = "" Then
-                Dim CustName As String = ""
-                CustName = xn.Attributes("CustomerName").Value
+                Dim CustName As String = xn.Attributes("CustomerName").Value
                 If Not xn.Attributes("GSTNumber") Is Nothing AndAlso Not xn.Attributes("GSTNumber").Value = "" Then
                     ' GSTIN is appended only when a customer name exists, e.g. "Name , GSTIN :
                     ' value".
@@ -285,7 +276,6 @@ Public Class JaltaNix
                 End If
             End If
 
-            CurrentDate = Now
             CurrentStep = "9"
 
             ' Only the exact, case-sensitive value "Bill" prints as BILL. The property is
@@ -307,9 +297,8 @@ Public Class JaltaNix
             FinalProdDS.ReadXml(sr)
             CurrentStep = "9.5"
             ' The column must exist before the loop below writes TotAmount into each row.
-            oColumn = New DataColumn("TotAmount", System.Type.GetType("System.Double"))
+            oColumn = New DataColumn("TotAmount", GetType(Double))
             FinalProdDS.Tables("Product").Columns.Add(oColumn)
-            Dim rowCount As Integer = FinalProdDS.Tables("Product").Rows.Count
             For Each dr As DataRow In FinalProdDS.Tables("Product").Rows
                 dr.Item("Quantity") = CType(dr.Item("Quantity"), Double)
                 ' Gives the amount per sale unit, e.g. BillAmount 120 with SaleUnit 10 gives 12.
@@ -417,7 +406,7 @@ Public Class JaltaNix
                 ElseIf i = 2 Then
                     ParameterKey = "BillHeaderMessage3"
                 End If
-                ParamsXMLNode = OptionsDocument.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & ParameterKey.ToString() & "']")
+                ParamsXMLNode = OptionsDocument.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & ParameterKey & "']")
                 ' Blank messages are skipped, and each non-blank one ends with a line break.
                 If Not ParamsXMLNode.Attributes("ParameterValue").Value = "" Then
                     sbAdd.Append(ParamsXMLNode.Attributes("ParameterValue").Value & vbCrLf)
