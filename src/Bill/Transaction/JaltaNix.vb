@@ -112,7 +112,7 @@ Public Class JaltaNix
     ''' them. Returns the filled report, or throws an ApplicationException that names the step
     ''' reached.
     ''' </summary>
-    Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
+    Public Function CreatePrint() As Object Implements IBillPrint.CreatePrint
         Dim CurrentStep As String = "0"
         Dim OptionsDocument As New XmlDocument
         
@@ -122,7 +122,7 @@ Public Class JaltaNix
         Dim StoreXML As String
         Dim StoreDocument As XmlDocument = Nothing
         Dim BillCopyListQuavivo As New RWBill4Quavivo()
-        Dim sbAdd As New System.Text.StringBuilder()
+        Dim sbAdd As New StringBuilder()
         Dim HeaderDocument As XmlDocument
         Dim StoreDetails4Print As XmlNode
         Dim DetailDocument As XmlDocument
@@ -222,7 +222,7 @@ Public Class JaltaNix
 
             CurrentStep = "6"
             BillCopyListQuavivo.cellStoreAddress.Text = sbAdd.ToString()
-            sbAdd = New System.Text.StringBuilder()
+            sbAdd = New StringBuilder()
             CurrentStep = "7"
             If Not xn.Attributes("BillNumber") Is Nothing AndAlso Not xn.Attributes("BillNumber").Value = "" Then
                 BillCopyListQuavivo.cellBillNum.Text = xn.Attributes("BillNumber").Value
@@ -266,7 +266,7 @@ Public Class JaltaNix
                 BillCopyListQuavivo.cellPatientAddress.Text += xn.Attributes("CACityName").Value
             End If
             CurrentStep = "8"
-            sbAdd = New System.Text.StringBuilder
+            sbAdd = New StringBuilder
 
             If Not xn.Attributes("PODStateName") Is Nothing AndAlso Not xn.Attributes("PODStateName").Value = "" Then
                 If Not xn.Attributes("PODState") Is Nothing AndAlso Not xn.Attributes("PODState").Value = "" Then
@@ -391,7 +391,7 @@ Public Class JaltaNix
             End If
 
             ' Header-Additional Lines-parameters
-            sbAdd = New System.Text.StringBuilder
+            sbAdd = New StringBuilder
             Dim ParameterKey As String = ""
             ' Loads only the option parameters of the group described as 'Bill'.
             BillOptionGroup = New OptionGroup("OptionGroupDescription = 'Bill'", Con)
